@@ -1,0 +1,2 @@
+@echo off
+start "" "%windir%\sysnative\osk.exe"
