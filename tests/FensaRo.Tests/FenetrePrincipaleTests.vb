@@ -83,9 +83,4 @@ Public Class FenetrePrincipaleTests
             If ouvert Then Assert.Equal("12,35", Forms.CALCULETTE.Promo_txt.Text)
         End Using
     End Sub
-
-    ''' <summary>A check box's click, as the mouse gives it.</summary>
-    Private Shared Sub Cliquer(ByVal boite As CheckBox)
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(boite, {EventArgs.Empty})
-    End Sub
 End Class
