@@ -44,6 +44,7 @@ Module Cashdro
             End If
             Dim octets() As Byte = Encoding.UTF8.GetBytes(reponse)
             contexte.Response.ContentType = "application/json"
+            contexte.Response.ContentLength64 = octets.Length
             contexte.Response.OutputStream.Write(octets, 0, octets.Length)
             contexte.Response.Close()
             Console.WriteLine("answer: " & reponse)
