@@ -15,10 +15,10 @@ Public MustInherit Class Fenetres
         For Each cle As String In {"Software\TPE", "Software\MITAREL", "Software\Cashlogy"}
             Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(cle, False)
         Next
-        Dispose()
+        MyClass.Dispose()
     End Sub
 
-    Public Sub Dispose() Implements IDisposable.Dispose
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
         Forms.Form1 = Nothing
         Forms.Form2 = Nothing
         Forms.CALCULETTE = Nothing
