@@ -21,7 +21,7 @@ Module Cashdro
             If demande("name") <> login Or demande("password") <> code Then
                 reponse = "{""code"":0,""data"":""wrong login or code""}"
             ElseIf demande("operation") = "startOperation" Then
-                Dim centimes, insere, rendu As Long
+                Dim insere, rendu As Long
                 Dim montant As RegularExpressions.Match = RegularExpressions.Regex.Match(If(demande("parameters"), ""), """amount""\s*:\s*""?(-?\d+)")
                 If montant.Success AndAlso Payer(CLng(montant.Groups(1).Value), insere, rendu) Then
                     id = (operations.Count + 1).ToString

@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 Public Class ClicsTests
     Inherits Fenetres
 
