@@ -31,7 +31,7 @@ Public Class CashdroTests
                                 contexte.Response.ContentLength64 = octets.Length
                                 contexte.Response.OutputStream.Write(octets, 0, octets.Length)
                                 contexte.Response.Close()
-                            Loop Until recues.Last()("operation") = "askOperation" Or reponse = depart And Not depart.StartsWith("{""code"":1")
+                            Loop Until recues.Last()("operation") = "askOperation" Or reponse.StartsWith("{""code"":0")
                             ecoute.Stop()
                             Return recues
                         End Function)
