@@ -213,6 +213,7 @@ Public Class Form2
         '''CASHLOGY CLIENT
 
         ip_txt.Text = LogCashlogyIP
+        ScreenClient.Text = logScreenClient
         port_txt.Text = LogCashlogyPORT
 
         If Logdualscreen = "1" Then

@@ -56,11 +56,23 @@ Public Class FenetrePrincipaleTests
     End Sub
 
     <Fact>
-    Public Sub TestOcrMontreLaCaptureEtLanceUneLecture()
-        Forms.Form1.Show()
-        Forms.Form1.Button4.PerformClick()
-        Assert.True(Forms.OCRion_Cash.Visible)
-        Assert.True(Forms.OCRion_Cash.Timer1.Enabled)
+    Public Sub TestOcrLitLeMontantSousLaFenetreDeCapture()
+        ' Windows are not see-through on X11: a low capture window puts the captured area (the code's
+        ' +30 px) just below it, where the amount is shown.
+        Forms.OCRion_Cash.OCRHeight_cash = "55"
+        Using ecran As New Form With {.StartPosition = FormStartPosition.Manual, .Location = New Drawing.Point(0, 30), .Size = New Drawing.Size(340, 60),
+                                      .FormBorderStyle = FormBorderStyle.None, .BackColor = Drawing.Color.White}
+            ecran.Controls.Add(New Label With {.Text = "Total 12,35", .AutoSize = True, .Font = New Drawing.Font(Drawing.FontFamily.GenericSansSerif, 14)})
+            ecran.Show()
+            Forms.Form1.Show()
+            Forms.Form1.Button4.PerformClick()
+            For essai As Integer = 1 To 100
+                If Forms.Form1.TotalCASH.Text = "12,35" Then Exit For
+                Attendre(100)
+            Next
+            Assert.Equal("12,35", Forms.OCRion_Cash.AmountCash)
+            Assert.Equal("12,35", Forms.Form1.TotalCASH.Text)
+        End Using
     End Sub
 
     <Theory>
