@@ -26,6 +26,7 @@ Public Class CALCULETTE
     ''' the pad.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
+        If Not IsNumeric(Promo_txt.Text) Then Exit Sub
         Promo_txt.Text = ajout_arrondi(Promo_txt.Text)
         Promo_txt.Text = FormatNumber(Promo_txt.Text, 2)
         If Form1.logTHEexec = "CASHDRO" Then
@@ -51,6 +52,7 @@ Public Class CALCULETTE
         OCRion_Cash.AmountCash = ""
     End Sub
     Private Sub Promo_txt_Click(sender As Object, e As EventArgs) Handles Promo_txt.Click
+        If Not IsNumeric(Promo_txt.Text) Then Exit Sub
         Promo_txt.Text = ajout_arrondi(Promo_txt.Text)
         Promo_txt.Text = FormatNumber(Promo_txt.Text, 2)
     End Sub
@@ -63,7 +65,7 @@ Public Class CALCULETTE
         Dim ARRONDI As Double = 0
         Dim Montant As String
         Dim Mont_RLTE As Double = 0
-        ' AMOUNT must be numeric; an empty pad makes this conversion throw.
+        ' AMOUNT must be numeric; the pad's clicks ignore an empty or mistyped amount.
         Dim CalculMont As Double = AMOUNT
         Montant = FormatNumber(AMOUNT, -1)
         Dim N As String = ""

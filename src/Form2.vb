@@ -246,11 +246,11 @@ Public Class Form2
     End Sub
 
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        ' The ShowDialog result is not read. After Cancel, the name still held in PrinterSettings
-        ' is copied to the box and saved to the registry at once.
+        ' Cancel keeps the printer already saved; OK copies the chosen name to the box and saves
+        ' it to the registry at once.
         Dim Dprint As New PrintDialog()
         Dprint.PrinterSettings.PrinterName = ""
-        Dprint.ShowDialog()
+        If Dprint.ShowDialog() <> DialogResult.OK Then Exit Sub
         Printer1.Text = Dprint.PrinterSettings.PrinterName
         logPrinter1 = Printer1.Text
     End Sub
@@ -281,10 +281,10 @@ Public Class Form2
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' SelectedPath is preset so the dialog opens at the drive root. The dialog result is not
-        ' read, so after Cancel the preset path is still non-empty and reaches the Else branch.
+        ' SelectedPath is preset so the dialog opens at the drive root. Cancel keeps the folder
+        ' already saved.
         FolderBrowserDialog1.SelectedPath = "c:\\"
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If FolderBrowserDialog1.SelectedPath = "" Then
             FolderBrowserDialog1.SelectedPath = "c:\\"
             ' The default folder is stored, but the text box is left unchanged, so a later Save
@@ -319,7 +319,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         FolderBrowserDialog1.SelectedPath = "c:\\"
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If FolderBrowserDialog1.SelectedPath = "" Then
             FolderBrowserDialog1.SelectedPath = "c:\\"
             logGloryRequest = FolderBrowserDialog1.RootFolder
@@ -334,7 +334,7 @@ Public Class Form2
     ''' </summary>
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
         FolderBrowserDialog1.SelectedPath = "c:\\"
-        FolderBrowserDialog1.ShowDialog()
+        If FolderBrowserDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         If FolderBrowserDialog1.SelectedPath = "" Then
             FolderBrowserDialog1.SelectedPath = "c:\\"
             logGloryResponse = FolderBrowserDialog1.RootFolder

@@ -35,10 +35,10 @@ Public Class OCRion_Cash
     End Property
     Public Sub scanOrion()
         ' Refresh repaints at once, so the transparent area shows the screen beneath before the
-        ' worker thread copies it.
+        ' capture copies it.
         Me.Invalidate()
         Me.Refresh()
-        ' Capture and OCR run on a separate thread so the form is not blocked while reading.
+        ' OCR runs on a separate thread so the form is not blocked while reading.
         Dim scanThread As Thread = New Thread(New ThreadStart(AddressOf scanOrion_thread))
         scanThread.SetApartmentState(System.Threading.ApartmentState.STA)
         scanThread.Start()
@@ -46,14 +46,20 @@ Public Class OCRion_Cash
     Public Sub scanOrion_thread()
         Try
         ' The picture box colour matches the form's TransparencyKey, so its area is see-through
-        ' and the copy picks up whatever lies behind the window.
-        Dim bmpTmp As New Bitmap(PictureBox1.Width, PictureBox1.Height)
+        ' and the copy picks up whatever lies behind the window. The capture touches the form and
+        ' its picture box, so it runs on the form's thread.
+        Dim bmpTmp As Bitmap = Nothing
+        Invoke(Sub()
+        bmpTmp = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         Dim g As Graphics = Graphics.FromImage(bmpTmp)
         g.CopyFromScreen(New System.Drawing.Point(Me.Location.X + PictureBox1.Location.X + 4, Me.Location.Y + PictureBox1.Location.Y + 30), New Drawing.Point(0, 0), bmpTmp.Size)
+        g.Dispose()
         PictureBox1.Image = bmpTmp
         PictureBox1.Image = Nothing
+        End Sub)
         Dim OCR As New IronOcr.AutoOcr
         Dim Result As IronOcr.OcrResult = OCR.Read(bmpTmp)
+        bmpTmp.Dispose()
         Dim t = RemoveNonNumeric(Result.Text.Trim)
         t = t.Trim
         ' header and AmountCash both get the same cleaned text. If capture or OCR throws, neither

@@ -22,6 +22,13 @@ Public Class DemarrageTests
     End Sub
 
     <Fact>
+    Public Sub UnPaveVideIgnoreLesClics()
+        Cliquer(Forms.CALCULETTE.Promo_txt)
+        Cliquer(Forms.CALCULETTE.PictureBox1)
+        Assert.Equal("", Forms.CALCULETTE.Promo_txt.Text)
+    End Sub
+
+    <Fact>
     Public Sub LaLectureNeGardeQueChiffresPointsEtVirgules()
         Dim nettoyer = GetType(FensaRo.OCRion_Cash).GetMethod("RemoveNonNumeric", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Assert.Equal("1.234,50", nettoyer.Invoke(Forms.OCRion_Cash, {"Total: 1.234,50 EUR"}))

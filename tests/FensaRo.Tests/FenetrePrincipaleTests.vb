@@ -58,8 +58,10 @@ Public Class FenetrePrincipaleTests
     <Fact>
     Public Sub TestOcrLitLeMontantSousLaFenetreDeCapture()
         ' Windows are not see-through on X11: a low capture window puts the captured area (the code's
-        ' +30 px) just below it, where the amount is shown.
+        ' +30 px) just below it, where the amount is shown. Cross-thread use of a control throws, as
+        ' under a debugger.
         Forms.OCRion_Cash.OCRHeight_cash = "55"
+        Control.CheckForIllegalCrossThreadCalls = True
         Using ecran As New Form With {.StartPosition = FormStartPosition.Manual, .Location = New Drawing.Point(0, 30), .Size = New Drawing.Size(340, 60),
                                       .FormBorderStyle = FormBorderStyle.None, .BackColor = Drawing.Color.White}
             ecran.Controls.Add(New Label With {.Text = "Total 12,35", .AutoSize = True, .Font = New Drawing.Font(Drawing.FontFamily.GenericSansSerif, 14)})

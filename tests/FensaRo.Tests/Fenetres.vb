@@ -23,6 +23,7 @@ Public MustInherit Class Fenetres
         Forms.Form2 = Nothing
         Forms.CALCULETTE = Nothing
         Forms.OCRion_Cash = Nothing
+        Control.CheckForIllegalCrossThreadCalls = False
     End Sub
 
     ''' <summary>Lets the forms' timers and events run for the given time.</summary>
