@@ -34,7 +34,7 @@ Partial Class CALCULETTE
         Me.Button3 = New System.Windows.Forms.Button()
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button1 = New System.Windows.Forms.Button()
-        Me.Promo_txt = New System.Windows.Forms.TextBox()
+        Me.Montant_txt = New System.Windows.Forms.TextBox()
         Me.PictureBox3 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.ReferenceTXT = New System.Windows.Forms.TextBox()
@@ -187,18 +187,18 @@ Partial Class CALCULETTE
         Me.Button1.Text = "1"
         Me.Button1.UseVisualStyleBackColor = False
         '
-        'Promo_txt
+        'Montant_txt
         '
-        Me.Promo_txt.BackColor = System.Drawing.Color.Yellow
-        Me.Promo_txt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Promo_txt.Font = New System.Drawing.Font("Arial", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Promo_txt.ForeColor = System.Drawing.Color.Black
-        Me.Promo_txt.Location = New System.Drawing.Point(13, 283)
-        Me.Promo_txt.Name = "Promo_txt"
-        Me.Promo_txt.ReadOnly = True
-        Me.Promo_txt.Size = New System.Drawing.Size(390, 48)
-        Me.Promo_txt.TabIndex = 423
-        Me.Promo_txt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.Montant_txt.BackColor = System.Drawing.Color.Yellow
+        Me.Montant_txt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Montant_txt.Font = New System.Drawing.Font("Arial", 26.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Montant_txt.ForeColor = System.Drawing.Color.Black
+        Me.Montant_txt.Location = New System.Drawing.Point(13, 283)
+        Me.Montant_txt.Name = "Montant_txt"
+        Me.Montant_txt.ReadOnly = True
+        Me.Montant_txt.Size = New System.Drawing.Size(390, 48)
+        Me.Montant_txt.TabIndex = 423
+        Me.Montant_txt.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'PictureBox3
         '
@@ -261,7 +261,7 @@ Partial Class CALCULETTE
         Me.Controls.Add(Me.ReferenceTXT)
         Me.Controls.Add(Me.PictureBox3)
         Me.Controls.Add(Me.PictureBox1)
-        Me.Controls.Add(Me.Promo_txt)
+        Me.Controls.Add(Me.Montant_txt)
         Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.Button8)
         Me.Controls.Add(Me.Button11)
@@ -298,7 +298,7 @@ Partial Class CALCULETTE
     Friend WithEvents Button3 As System.Windows.Forms.Button
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Friend WithEvents Promo_txt As System.Windows.Forms.TextBox
+    Friend WithEvents Montant_txt As System.Windows.Forms.TextBox
     Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents ReferenceTXT As System.Windows.Forms.TextBox

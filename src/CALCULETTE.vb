@@ -7,7 +7,7 @@ Public Class CALCULETTE
     ''' The comma key shares this handler, so it is appended like a digit.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button2.Click, Button10.Click, Button9.Click, Button8.Click, Button7.Click, Button6.Click, Button5.Click, Button4.Click, Button3.Click, Button12.Click, Button1.Click
-        Promo_txt.Text &= sender.text
+        Montant_txt.Text &= sender.text
         sender.backcolor = Color.Yellow
     End Sub
     Private Sub Button12_Leave(sender As Object, e As EventArgs) Handles Button12.Leave, Button9.Leave, Button8.Leave, Button7.Leave, Button6.Leave, Button5.Leave, Button4.Leave, Button3.Leave, Button10.Leave, Button2.Leave, Button1.Leave
@@ -18,7 +18,7 @@ Public Class CALCULETTE
         Me.Close()
     End Sub
     Private Sub Button11_Click(sender As Object, e As EventArgs) Handles Button11.Click
-        Promo_txt.Text = ""
+        Montant_txt.Text = ""
 
     End Sub
     ''' <summary>
@@ -26,35 +26,35 @@ Public Class CALCULETTE
     ''' the pad.
     ''' </summary>
     Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
-        If Not IsNumeric(Promo_txt.Text) Then Exit Sub
-        Promo_txt.Text = ajout_arrondi(Promo_txt.Text)
-        Promo_txt.Text = FormatNumber(Promo_txt.Text, 2)
+        If Not IsNumeric(Montant_txt.Text) Then Exit Sub
+        Montant_txt.Text = ajout_arrondi(Montant_txt.Text)
+        Montant_txt.Text = FormatNumber(Montant_txt.Text, 2)
         If Form1.logTHEexec = "CASHDRO" Then
-            Form1.Cashdro(Promo_txt.Text)
+            Form1.Cashdro(Montant_txt.Text)
         End If
         If Form1.logTHEexec = "CASHDRO-USB" Then
-            Form1.CashdroUSB(Promo_txt.Text)
+            Form1.CashdroUSB(Montant_txt.Text)
         End If
         If Form1.logTHEexec = "CASHLOGY-EXPRESS" Then
-            Form1.cashlogyexpress(Promo_txt.Text)
+            Form1.cashlogyexpress(Montant_txt.Text)
         End If
         If Form1.logTHEexec = "CASHLOGY-CLIENT" Then
-            Form1.cashlogyClient(Promo_txt.Text)
+            Form1.cashlogyClient(Montant_txt.Text)
         End If
         ' Both Glory models also receive the reference text.
         If Form1.logTHEexec = "GLORY.WS-CI10" Then
-            Form1.winnersysglory(Promo_txt.Text, ReferenceTXT.Text)
+            Form1.winnersysglory(Montant_txt.Text, ReferenceTXT.Text)
         End If
         If Form1.logTHEexec = "GLORY.WS-CI05" Then
-            Form1.winnersysglory(Promo_txt.Text, ReferenceTXT.Text)
+            Form1.winnersysglory(Montant_txt.Text, ReferenceTXT.Text)
         End If
         ' The pending amount is cleared even when no machine name matched.
         OCRion_Cash.AmountCash = ""
     End Sub
-    Private Sub Promo_txt_Click(sender As Object, e As EventArgs) Handles Promo_txt.Click
-        If Not IsNumeric(Promo_txt.Text) Then Exit Sub
-        Promo_txt.Text = ajout_arrondi(Promo_txt.Text)
-        Promo_txt.Text = FormatNumber(Promo_txt.Text, 2)
+    Private Sub Montant_txt_Click(sender As Object, e As EventArgs) Handles Montant_txt.Click
+        If Not IsNumeric(Montant_txt.Text) Then Exit Sub
+        Montant_txt.Text = ajout_arrondi(Montant_txt.Text)
+        Montant_txt.Text = FormatNumber(Montant_txt.Text, 2)
     End Sub
     ''' <summary>
     ''' Rounds to the nearest five cents using the last cent digit: 0-2 become 0, 3-7 become 5, 8-9

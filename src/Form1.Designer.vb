@@ -60,10 +60,10 @@ Partial Class Form1
         Me.clickMonnayeur = New System.Windows.Forms.Button()
         Me.clickBancontact = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
-        Me.MenuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ManuelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ConfigurationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LicenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ContactToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ContactToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UpdateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.TrackBar1 = New System.Windows.Forms.TrackBar()
@@ -437,26 +437,26 @@ Partial Class Form1
         'MenuStrip1
         '
         Me.MenuStrip1.Font = New System.Drawing.Font("Arial Narrow", 8.25!)
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MenuToolStripMenuItem, Me.ManuelToolStripMenuItem, Me.LicenceToolStripMenuItem, Me.ContactToolStripMenuItem1, Me.UpdateToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExitToolStripMenuItem, Me.ConfigurationToolStripMenuItem, Me.LicenceToolStripMenuItem, Me.ContactToolStripMenuItem, Me.UpdateToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(425, 26)
         Me.MenuStrip1.TabIndex = 96
         Me.MenuStrip1.Text = "MenuStrip1"
         '
-        'MenuToolStripMenuItem
+        'ExitToolStripMenuItem
         '
-        Me.MenuToolStripMenuItem.Font = New System.Drawing.Font("Bahnschrift SemiBold", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MenuToolStripMenuItem.Name = "MenuToolStripMenuItem"
-        Me.MenuToolStripMenuItem.Size = New System.Drawing.Size(46, 22)
-        Me.MenuToolStripMenuItem.Text = "Exit"
+        Me.ExitToolStripMenuItem.Font = New System.Drawing.Font("Bahnschrift SemiBold", 11.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(46, 22)
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
-        'ManuelToolStripMenuItem
+        'ConfigurationToolStripMenuItem
         '
-        Me.ManuelToolStripMenuItem.Font = New System.Drawing.Font("Bahnschrift SemiBold", 11.0!)
-        Me.ManuelToolStripMenuItem.Name = "ManuelToolStripMenuItem"
-        Me.ManuelToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
-        Me.ManuelToolStripMenuItem.Text = "Configuration"
+        Me.ConfigurationToolStripMenuItem.Font = New System.Drawing.Font("Bahnschrift SemiBold", 11.0!)
+        Me.ConfigurationToolStripMenuItem.Name = "ConfigurationToolStripMenuItem"
+        Me.ConfigurationToolStripMenuItem.Size = New System.Drawing.Size(109, 22)
+        Me.ConfigurationToolStripMenuItem.Text = "Configuration"
         '
         'LicenceToolStripMenuItem
         '
@@ -465,12 +465,12 @@ Partial Class Form1
         Me.LicenceToolStripMenuItem.Size = New System.Drawing.Size(72, 22)
         Me.LicenceToolStripMenuItem.Text = "License"
         '
-        'ContactToolStripMenuItem1
+        'ContactToolStripMenuItem
         '
-        Me.ContactToolStripMenuItem1.Font = New System.Drawing.Font("Bahnschrift SemiBold", 11.0!)
-        Me.ContactToolStripMenuItem1.Name = "ContactToolStripMenuItem1"
-        Me.ContactToolStripMenuItem1.Size = New System.Drawing.Size(70, 22)
-        Me.ContactToolStripMenuItem1.Text = "Contact"
+        Me.ContactToolStripMenuItem.Font = New System.Drawing.Font("Bahnschrift SemiBold", 11.0!)
+        Me.ContactToolStripMenuItem.Name = "ContactToolStripMenuItem"
+        Me.ContactToolStripMenuItem.Size = New System.Drawing.Size(70, 22)
+        Me.ContactToolStripMenuItem.Text = "Contact"
         '
         'UpdateToolStripMenuItem
         '
@@ -818,11 +818,11 @@ Partial Class Form1
     Friend WithEvents clickMonnayeur As Button
     Friend WithEvents clickBancontact As Button
     Friend WithEvents MenuStrip1 As MenuStrip
-    Friend WithEvents MenuToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ContactToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ContactToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents LicenceToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents Button7 As Button
-    Friend WithEvents ManuelToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ConfigurationToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents TrackBar1 As TrackBar
     Friend WithEvents Label2 As Label
     Friend WithEvents Label1 As Label

@@ -23,9 +23,9 @@ Public Class DemarrageTests
 
     <Fact>
     Public Sub UnPaveVideIgnoreLesClics()
-        Cliquer(Forms.CALCULETTE.Promo_txt)
+        Cliquer(Forms.CALCULETTE.Montant_txt)
         Cliquer(Forms.CALCULETTE.PictureBox1)
-        Assert.Equal("", Forms.CALCULETTE.Promo_txt.Text)
+        Assert.Equal("", Forms.CALCULETTE.Montant_txt.Text)
     End Sub
 
     <Fact>

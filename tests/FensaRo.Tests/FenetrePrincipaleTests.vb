@@ -35,7 +35,7 @@ Public Class FenetrePrincipaleTests
         Forms.Form1.TotalCASH.Text = "12,35"
         Forms.Form1.Button1.PerformClick()
         Assert.True(Forms.CALCULETTE.Visible)
-        Assert.Equal("12,35", Forms.CALCULETTE.Promo_txt.Text)
+        Assert.Equal("12,35", Forms.CALCULETTE.Montant_txt.Text)
         Assert.False(Forms.CALCULETTE.ReferenceTXT.Visible)
         Forms.CALCULETTE.Close()
         Forms.Form2.logActiverReference = "1"
@@ -94,7 +94,7 @@ Public Class FenetrePrincipaleTests
             Forms.Form1.ZTCASHy1.Text = "20"
             Attendre(700)
             Assert.Equal(ouvert, Forms.CALCULETTE.Visible)
-            If ouvert Then Assert.Equal("12,35", Forms.CALCULETTE.Promo_txt.Text)
+            If ouvert Then Assert.Equal("12,35", Forms.CALCULETTE.Montant_txt.Text)
         End Using
     End Sub
 End Class

@@ -44,7 +44,7 @@ Public MustInherit Class Fenetres
     Protected Sub Envoyer(ByVal machine As String, ByVal montant As String, Optional ByVal reference As String = "")
         Forms.Form1.Show()
         Forms.Form1.THEexec.SelectedItem = machine
-        Forms.CALCULETTE.Promo_txt.Text = montant
+        Forms.CALCULETTE.Montant_txt.Text = montant
         Forms.CALCULETTE.ReferenceTXT.Text = reference
         Cliquer(Forms.CALCULETTE.PictureBox1)
     End Sub
