@@ -1,7 +1,5 @@
 Public Class CALCULETTE
-    Dim objColor As Color = Color.PaleTurquoise
     Dim objColor2 As Color = Color.LemonChiffon
-    Dim objColor3 As Color = Color.MediumSpringGreen
 
     ''' <summary>
     ''' The comma key shares this handler, so it is appended like a digit.
@@ -61,10 +59,7 @@ Public Class CALCULETTE
     ''' carry up. Examples: 12,32 -&gt; 12,30; 12,36 -&gt; 12,35; 12,38 -&gt; 12,40.
     ''' </summary>
     Function ajout_arrondi(ByVal AMOUNT As String)
-        Dim monTest As Boolean = True
-        Dim ARRONDI As Double = 0
         Dim Montant As String
-        Dim Mont_RLTE As Double = 0
         ' AMOUNT must be numeric; the pad's clicks ignore an empty or mistyped amount.
         Dim CalculMont As Double = AMOUNT
         Montant = FormatNumber(AMOUNT, -1)
@@ -75,17 +70,12 @@ Public Class CALCULETTE
         N = FormatNumber(N, 2)
         If IsNumeric(N) And N.IndexOf(",") >= 0 Then
             Dim NN As String = Strings.Right(N, 1)
-            ARRONDI = NN
             If Val(NN) < 3 Then
-                monTest = True
                 NN = "0"
-                ARRONDI = Math.Abs((ARRONDI - 0) / 100)
                 N = N.Substring(0, N.Length - 1)
                 N = N & "0"
             End If
             If Val(NN) > 7 Then
-                ARRONDI = Math.Abs((ARRONDI - 10) / 100)
-                monTest = False
                 Dim DIF As Double = 0
                 DIF = (10 - NN) / 100
                 ' Adding the difference rather than editing the text lets 9,98 carry to 10,00.
@@ -93,19 +83,10 @@ Public Class CALCULETTE
                 N = FormatNumber(CalculMont, 2)
             End If
             If Val(NN) >= 3 And Val(NN) <= 7 Then
-                ARRONDI = Math.Abs((ARRONDI - 5) / 100)
-                If Val(NN) >= 3 And Val(NN) <= 5 Then
-                    monTest = False
-                End If
-                If Val(NN) <= 7 And Val(NN) > 5 Then
-                    monTest = True
-                End If
                 NN = "5"
                 N = N.Substring(0, N.Length - 1)
                 N = N & "5"
             End If
-            Mont_RLTE = FormatNumber(N, 2)
-            Mont_RLTE = FormatCurrency(N, 2)
             CalculMont = N
         End If
         Return CalculMont

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 ''' <summary>
 ''' Settings window for the checkout station. Each Friend property reads or writes one registry
 ''' value as a string, with no caching, so every read hits the registry. Flags are stored as "1" or

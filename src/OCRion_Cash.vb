@@ -40,7 +40,7 @@ Public Class OCRion_Cash
         Me.Refresh()
         ' OCR runs on a separate thread so the form is not blocked while reading.
         Dim scanThread As Thread = New Thread(New ThreadStart(AddressOf scanOrion_thread))
-        scanThread.SetApartmentState(System.Threading.ApartmentState.STA)
+        scanThread.SetApartmentState(ApartmentState.STA)
         scanThread.Start()
     End Sub
     Public Sub scanOrion_thread()
@@ -52,7 +52,7 @@ Public Class OCRion_Cash
         Invoke(Sub()
         bmpTmp = New Bitmap(PictureBox1.Width, PictureBox1.Height)
         Dim g As Graphics = Graphics.FromImage(bmpTmp)
-        g.CopyFromScreen(New System.Drawing.Point(Me.Location.X + PictureBox1.Location.X + 4, Me.Location.Y + PictureBox1.Location.Y + 30), New Drawing.Point(0, 0), bmpTmp.Size)
+        g.CopyFromScreen(New Point(Me.Location.X + PictureBox1.Location.X + 4, Me.Location.Y + PictureBox1.Location.Y + 30), New Point(0, 0), bmpTmp.Size)
         g.Dispose()
         PictureBox1.Image = bmpTmp
         PictureBox1.Image = Nothing
@@ -60,12 +60,11 @@ Public Class OCRion_Cash
         Dim OCR As New IronOcr.AutoOcr
         Dim Result As IronOcr.OcrResult = OCR.Read(bmpTmp)
         bmpTmp.Dispose()
-        Dim t = RemoveNonNumeric(Result.Text.Trim)
-        t = t.Trim
+        Dim t = RemoveNonNumeric(Result.Text)
         ' header and AmountCash both get the same cleaned text. If capture or OCR throws, neither
         ' is written and the previous values stay.
         header = t
-        AmountCash = t.Trim
+        AmountCash = t
         Catch ex As Exception
         End Try
     End Sub
@@ -77,7 +76,7 @@ Public Class OCRion_Cash
     Private Function RemoveNonNumeric(ByVal s As String) As String
         Dim sb As New Text.StringBuilder
         For Each c As Char In s
-            If Char.IsNumber(c) = True Or c = "0" Or c = "." Or c = "," Then
+            If Char.IsNumber(c) Or c = "." Or c = "," Then
                 sb.Append(c)
             End If
         Next
