@@ -117,7 +117,7 @@ Public Class Form2
         LogCashlogyPORT = port_txt.Text
         logScreenClient = ScreenClient.Text
 
-        '''CAHDRO CLIENT
+        '''CASHDRO CLIENT
         logCashdroIP = CashdroIP.Text
         logCashdroCode = CashdroCode.Text
         logCashdroLogin = CashdroLogin.Text
@@ -227,7 +227,7 @@ Public Class Form2
             LockKeyboard.Checked = False
         End If
 
-        '''CAHDRO CLIENT
+        '''CASHDRO CLIENT
         CashdroIP.Text = logCashdroIP
         CashdroCode.Text = logCashdroCode
         CashdroLogin.Text = logCashdroLogin
